@@ -1,0 +1,59 @@
+Partial Class WCstartup
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents PcCleaner As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DriveLocker As System.Windows.Forms.ToolStripButton
+    Friend WithEvents USBLocker As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ApplicationLocker As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Password As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FolderLocker As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Misc As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LogoGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxMain As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelHeader As System.Windows.Forms.Label
+    Friend WithEvents LabelSubHeader As System.Windows.Forms.Label
+    Friend WithEvents LabelBody As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxPcCleaner As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonSubClose As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents GroupBoxDrive As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxUsb As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonUnlockUsb As System.Windows.Forms.Button
+    Friend WithEvents ButtonLockUsb As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxFolder As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonBrowse As System.Windows.Forms.Button
+    Friend WithEvents TextBoxFolder As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ButtonUnlockFolder As System.Windows.Forms.Button
+    Friend WithEvents ButtonLockFolder As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxApp As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonUnlockApp As System.Windows.Forms.Button
+    Friend WithEvents ButtonLockApp As System.Windows.Forms.Button
+    Friend WithEvents ButtonGetAppList As System.Windows.Forms.Button
+    Friend WithEvents TextBoxAppName As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents ListBoxApplist As System.Windows.Forms.ListBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents ButtonBrowseFile As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents GroupBoxMisc As System.Windows.Forms.GroupBox
+    Friend WithEvents Lock As System.Windows.Forms.Button
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents ButtonRunUnlock As System.Windows.Forms.Button
+    Friend WithEvents ButtonTrayShow As System.Windows.Forms.Button
+    Friend WithEvents ButtonTrayHide As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents ButtonUninstallUnlock As System.Windows.Forms.Button
+    Friend WithEvents ButtonUninstallLock As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+
+End Class

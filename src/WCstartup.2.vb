@@ -1,0 +1,187 @@
+Imports System.IO
+Imports Microsoft.Win32
+Imports System.Security.Permissions
+Imports System.Security.AccessControl
+Imports System.Threading
+
+Partial Public Class WCstartup
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Label8_Click(sender As Object, e As EventArgs) Handles Label8.Click
+        Try
+            Process.Start("http://www.zenverio.com")
+        Catch ex As Exception
+            ' Any failure to launch the default browser is reported as a locked browser.
+            MsgBox("You have locked your browser", MsgBoxStyle.Exclamation, "Browser Unavailable")
+        End Try
+    End Sub
+
+    Private Sub resetall()
+
+        ' Reverses the hover handlers, which hide the sub-header and replace the header and body
+        ' text.
+        LabelSubHeader.Visible = True
+        LabelHeader.Text = "Windows Controller"
+        LabelBody.Text = bodytext
+        ButtonSubClose.Visible = False
+        ' Cleared first so that repeated resets do not duplicate drive entries.
+        ComboBoxDrives.Items.Clear()
+        For Each d As Object In DriveInfo.GetDrives()
+            If (d.DriveType = DriveType.Fixed) Then
+                ' DriveInfo.ToString gives the root name, so an item reads like "C:\  Drive".
+                ComboBoxDrives.Items.Add(d.ToString & "  Drive")
+            End If
+        Next
+        ' Throws when no fixed drive was listed, and the group boxes below then keep their current
+        ' visibility.
+        ComboBoxDrives.SelectedIndex = 0
+        ButtonUnlockApp.Enabled = False
+        GroupBoxPcCleaner.Visible = False
+        GroupBoxDrive.Visible = False
+        GroupBoxUsb.Visible = False
+        GroupBoxFolder.Visible = False
+        GroupBoxApp.Visible = False
+        GroupBoxMisc.Visible = False
+        GroupBoxPassword.Visible = False
+    End Sub
+
+    Private Sub successLog(Optional ByVal flag As String = "l", Optional ByVal msg As String = "Request has been processed successfully.")
+        ' Only "l" gets the logoff wording; any other flag gets the restart wording.
+        If flag = "l" Then
+            msg &= vbCrLf & vbCrLf & "You might have to Logoff the Windows session for the changes to come into effect." & vbCrLf
+        Else
+            msg &= vbCrLf & vbCrLf & "You might have to Restart the Windows session for the changes to come into effect." & vbCrLf
+        End If
+        msg &= "Press Yes to Logoff now <or> No to Logoff later manually."
+        ' Shown modally, so the question only appears after SplashWait is dismissed.
+        SplashWait.ShowDialog()
+        If MsgBox(msg, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Success") = MsgBoxResult.Yes Then
+            Try
+                ' Builds "shutdown -l -f" for logoff or "-r -f" for restart, where -f forces
+                ' running applications to close. Launch failures are ignored so the form still
+                ' closes.
+                Process.Start("shutdown", "-" & flag & " -f")
+            Catch ex As Exception
+            End Try
+            ' Closing raises FormClosing, which opens the product web page.
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub WCstartup_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            ' Runs on every close, including the close after a logoff request.
+            Process.Start("https://www.zenverio.com/windows_controller.html")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub initial() 'for the first time use only
+        Try
+            SplashWait.ShowDialog()
+            ' Writing under HKEY_LOCAL_MACHINE needs administrative rights; a failure on either
+            ' write lands in the Catch below.
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\Software\Policies\bcode", "bflag", "xxxxx", RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "ver", "700038", RegistryValueKind.String)
+        Catch ex As Exception
+            MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+        End Try
+    End Sub
+
+    Private Sub WCstartup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Try
+            ' GetValue returns Nothing when the key itself is missing, so ToString throws and the
+            ' Catch runs initial(); this is the first-run path. A key that exists without "bflag"
+            ' yields "0" and exits instead.
+            If Not (My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\Software\Policies\bcode", "bflag", "0").ToString = "xxxxx") Then
+                MsgBox("Same registration key was found on multiple computers." & vbCrLf & "Application has been Blocked", MsgBoxStyle.Critical, "Application Blocked")
+                ' Ends the process at once, before the form is shown.
+                Environment.Exit(0)
+            End If
+        Catch ex As Exception
+            ' Errors inside initial() are handled there, so loading always continues past this
+            ' point.
+            initial()
+        End Try
+
+        ' Any failure in this block, such as a missing processor entry, skips the "pFlag" password
+        ' check at the end of the block.
+        Try
+            Dim os As OperatingSystem = Environment.OSVersion 'For previous VB 2.0-5.0 use the GetVersion API
+            LabelOS.Text = My.Computer.Info.OSFullName.ToString & " " & os.ServicePack.ToString & vbCrLf
+            LabelOS.Text &= My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", Nothing).ToString & ", "
+            ' Uses decimal gigabytes for the threshold and the GB figure but binary megabytes
+            ' below it. For example, 8,589,934,592 bytes gives 8.59, shown as "9 GB RAM".
+            ' 536,870,912 bytes is under 1, so it is shown as "512 MB RAM".
+            If My.Computer.Info.TotalPhysicalMemory / 1000000000 < 1 Then
+                LabelOS.Text &= (Math.Round(My.Computer.Info.TotalPhysicalMemory / 1048576).ToString & " MB RAM")
+            Else
+                LabelOS.Text &= (Math.Round(My.Computer.Info.TotalPhysicalMemory / 1000000000).ToString & " GB RAM")
+            End If
+            If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pFlag", "0").ToString = "1" Then
+                ' When "pFlag" is "1", anything other than OK from the Admin dialog ends the
+                ' application.
+                If Not (Admin.ShowDialog() = DialogResult.OK) Then Environment.Exit(0)
+            End If
+        Catch ex As Exception
+            MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+        End Try
+
+        ' Must be built before resetall() runs, because resetall copies it into LabelBody.
+        bodytext = vbCrLf & vbCrLf & "Windows Controller is the number-one tool for cleaning your Windows PC by detecting and removing Junk files, Browser cache and other unnecessary files." & vbCrLf & vbCrLf
+        bodytext &= "It's a lightweight utility to protects your privacy online and makes your computer faster and more secure. Easy to use, a small and fast downloadable free App." & vbCrLf & vbCrLf
+        bodytext &= "This application is very useful if you want restrict the use of USB ports, certain disk drives, Folders or applications on your computer for security reasons, and many more.. ." & vbCrLf & vbCrLf
+        bodytext &= "Only constraints are: The users must have Administrative Privilege and installed Dot Net Framework which is free downloadable from Zenverio's website."
+
+        Try
+            resetall()
+            ' Sets the Explorer DisallowRun policy for the current user. Errors here and in
+            ' resetall are silently ignored.
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "DisallowRun", "00000001", RegistryValueKind.DWord)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub PcCleaner_MouseEnter(sender As Object, e As EventArgs) Handles PcCleaner.MouseEnter
+        ' A visible ButtonSubClose means a feature panel is open. Hover text is only swapped in
+        ' while no panel is open, so hovering never overwrites an open panel's content.
+        If ButtonSubClose.Visible = False Then
+            subtext = "PC Cleaner is the striking feature of Windows Control for cleaning your Windows System. It protects your privacy online and makes your computer faster and more secure. " & vbCrLf & vbCrLf
+            subtext &= "PC Cleaner will clean all areas of your computer:" & vbCrLf & vbCrLf
+            subtext &= ">> Windows: Recycle Bin, Recent Documents, Temporary files and Log files, Service Pack Backup, etc." & vbCrLf & vbCrLf
+            subtext &= ">> Google Chrome && Firefox: Temporary files, history, cookies, download history from history." & vbCrLf & vbCrLf
+            subtext &= ">> Internet Explorer: Temporary files, history, cookies, Autocomplete, index.dat." & vbCrLf & vbCrLf
+            subtext &= ">> Opera && Safari: Temporary files, history, cookies." & vbCrLf & vbCrLf
+            subtext &= ">> Registry Cleaner: Advanced features to remove unused and old registry entries."
+            LabelSubHeader.Visible = False
+            LabelHeader.Text = "Clean and Make Your PC Faster"
+            LabelBody.Text = subtext
+        End If
+    End Sub
+
+    Private Sub DriveLocker_MouseEnter(sender As Object, e As EventArgs) Handles DriveLocker.MouseEnter
+        If ButtonSubClose.Visible = False Then
+            subtext = vbCrLf & "Hard Drive:" & vbCrLf & "As a useful security feature tone can block user access to specific drives." & vbCrLf & vbCrLf
+            subtext &= "This cannot only be a good privacy protection tool but also be used as a strong intellectual property protection feature. " & vbCrLf & vbCrLf & vbCrLf & vbCrLf
+            subtext &= "CD/DVD Rom:" & vbCrLf & "The CD ROM of your windows machine will not be accessible any more (actually not visible)." & vbCrLf & vbCrLf
+            subtext &= "The reasons you may need to disable/enable the CD ROM vary according to your needs "
+            subtext &= " (i.e. you don't want to allow the users of your company to install or run applications via CD/DVD-ROM)."
+            LabelSubHeader.Visible = False
+            LabelHeader.Text = "Secure Hard Drive/CD/DVD ROM"
+            LabelBody.Text = subtext
+        End If
+    End Sub
+
+    Private Sub ApplicationLocker_MouseEnter(sender As Object, e As EventArgs) Handles ApplicationLocker.MouseEnter
+        If ButtonSubClose.Visible = False Then
+            subtext = vbCrLf & "Do you want to limit what applications can be used on your system?" & vbCrLf & vbCrLf
+            subtext &= "Application Locker is developed as a small and easy-to-use program that allows you to block any application with a simple mouse click." & vbCrLf & vbCrLf
+            subtext &= "Application Locker is really useful for parents who want to restrict their children's use of your computer, or just to keep certain programs out of reach of other users. It's limited to locking .EXE files, so you can't use it to lock the control panel, which is a shame. "
+            LabelBody.Text = subtext
+            LabelSubHeader.Visible = False
+            LabelHeader.Text = "Secure Application(s)"
+        End If
+    End Sub
+
+End Class
