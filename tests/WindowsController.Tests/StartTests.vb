@@ -1,0 +1,82 @@
+Imports System.IO
+Imports Microsoft.Win32
+
+Public Class StartTests
+
+    <Fact>
+    Public Sub FirstStartWritesTheFlagsAndOpensHome()
+        ClearRegistry()
+        Using form As New WCstartup()
+            form.Show()
+            Assert.Equal("xxxxx", Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\Software\Policies\bcode", "bflag", Nothing))
+            Assert.Equal("700038", Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "ver", Nothing))
+            Assert.Equal("Windows Controller", form.LabelHeader.Text)
+            Assert.StartsWith(vbCrLf & vbCrLf & "Windows Controller is", form.LabelBody.Text)
+            Assert.Contains(Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", Nothing).ToString, form.LabelOS.Text)
+            Assert.Equal(1, Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer", "DisallowRun", Nothing))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BlockedStartSaysSoAndEnds()
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString)).FullName
+        WriteValue(folder, "SYSTEM\Software\Policies\bcode", "bflag", "copied")
+        Using program As Process = StartProgram(folder)
+            PressIn("Application Blocked", "Return")
+            Assert.True(program.WaitForExit(20000))
+        End Using
+        Assert.Contains(">copied<", File.ReadAllText(Path.Combine(folder, "LocalMachine/system/software/policies/bcode/values.xml")))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordAtStartRefusesAWrongOneAndTakesTheRightOne()
+        ClearRegistry()
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\Software\Policies\bcode", "bflag", "xxxxx")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pFlag", "1")
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pHash", Admin.passwordHash("open sesame"))
+        Dim said As New List(Of String)
+        Answer("Wrong Password", DialogResult.OK, said)
+        Later(Function()
+                  Dim dialog As Admin = OpenForm("Windows Controller Password")
+                  If dialog Is Nothing Then Return False
+                  dialog.TextBoxPassword.Text = "open"
+                  dialog.ButtonOK.PerformClick()
+                  dialog.TextBoxPassword.Text = "open sesame"
+                  dialog.ButtonOK.PerformClick()
+                  Return True
+              End Function)
+        Using form As New WCstartup()
+            form.Show()
+            Assert.Equal(1, said.Count)
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancelAtThePasswordEnds()
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString)).FullName
+        WriteValue(folder, "SYSTEM\Software\Policies\bcode", "bflag", "xxxxx")
+        WriteValue(folder, "SOFTWARE\Policies\BTree", "pFlag", "1")
+        WriteValue(folder, "HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", "CPU")
+        Using program As Process = StartProgram(folder)
+            PressIn("Windows Controller Password", "Escape")
+            Assert.True(program.WaitForExit(20000))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub YesToTheLogoffOfferRunsShutdown()
+        Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "shutdown.log")
+        File.Delete(log)
+        Using form As WCstartup = Started()
+            Answer("Success", DialogResult.Yes)
+            form.GetType().GetMethod("successLog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {"l", "Done."})
+            For i As Integer = 1 To 100
+                If File.Exists(log) Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal("-l -f", File.ReadAllText(log).Trim())
+        End Using
+    End Sub
+
+End Class
