@@ -184,4 +184,91 @@ Partial Public Class WCstartup
         End If
     End Sub
 
+    Private Sub USBLocker_MouseEnter(sender As Object, e As EventArgs) Handles USBLocker.MouseEnter
+        If ButtonSubClose.Visible = False Then
+            subtext = vbCrLf & "Do you want to stop others from copying your data to a pen drive or an external hard disk?" & vbCrLf & vbCrLf
+            subtext &= "USB Locker locks the USB storage devices of your computer with a single click, so no pen drive, memory card or external hard disk can be read or written. " & vbCrLf & vbCrLf
+            subtext &= "Your USB mouse, keyboard and printer keep working, and one more click unlocks the USB storage again."
+            LabelSubHeader.Visible = False
+            LabelHeader.Text = "Secure USB Storage"
+            LabelBody.Text = subtext
+        End If
+    End Sub
+
+    Private Sub FolderLocker_MouseEnter(sender As Object, e As EventArgs) Handles FolderLocker.MouseEnter
+        If ButtonSubClose.Visible = False Then
+            subtext = vbCrLf & "Do you keep private files that others must not open?" & vbCrLf & vbCrLf
+            subtext &= "Folder Locker denies every user access to the folder you choose, so nobody can open, copy, change or delete what it holds. " & vbCrLf & vbCrLf
+            subtext &= "Unlock the folder again whenever you need it."
+            LabelSubHeader.Visible = False
+            LabelHeader.Text = "Secure Folder(s)"
+            LabelBody.Text = subtext
+        End If
+    End Sub
+
+    Private Sub Misc_MouseEnter(sender As Object, e As EventArgs) Handles Misc.MouseEnter
+        If ButtonSubClose.Visible = False Then
+            subtext = vbCrLf & "Lock the parts of Windows that other users should leave alone:" & vbCrLf & vbCrLf
+            subtext &= ">> RUN Command: hide the Run command of the Start menu." & vbCrLf & vbCrLf
+            subtext &= ">> Desktop Screen: hide every icon of the Desktop." & vbCrLf & vbCrLf
+            subtext &= ">> Registry Editor: keep users from opening the Registry Editor." & vbCrLf & vbCrLf
+            subtext &= ">> Tray Icons: hide the icons of the notification area of the taskbar."
+            LabelSubHeader.Visible = False
+            LabelHeader.Text = "Miscellaneous Settings"
+            LabelBody.Text = subtext
+        End If
+    End Sub
+
+    Private Sub Password_MouseEnter(sender As Object, e As EventArgs) Handles Password.MouseEnter
+        If ButtonSubClose.Visible = False Then
+            subtext = vbCrLf & "Keep others from undoing your settings." & vbCrLf & vbCrLf
+            subtext &= "Protect Windows Controller with a password: it is asked for every time the application starts, and only the right one opens it. " & vbCrLf & vbCrLf
+            subtext &= "Remove the password whenever you no longer need it."
+            LabelSubHeader.Visible = False
+            LabelHeader.Text = "Secure Windows Controller"
+            LabelBody.Text = subtext
+        End If
+    End Sub
+
+    ' Opens a feature panel in place of the home text; ButtonSubClose goes back home.
+    Private Sub openPanel(ByVal panel As GroupBox, ByVal header As String)
+        resetall()
+        panel.Visible = True
+        ButtonSubClose.Visible = True
+        LabelSubHeader.Visible = False
+        LabelHeader.Text = header
+    End Sub
+
+    Private Sub PcCleaner_Click(sender As Object, e As EventArgs) Handles PcCleaner.Click
+        openPanel(GroupBoxPcCleaner, "PC Cleaner")
+    End Sub
+
+    Private Sub DriveLocker_Click(sender As Object, e As EventArgs) Handles DriveLocker.Click
+        openPanel(GroupBoxDrive, "Hard Drive and CD/DVD ROM Locker")
+    End Sub
+
+    Private Sub USBLocker_Click(sender As Object, e As EventArgs) Handles USBLocker.Click
+        openPanel(GroupBoxUsb, "USB Storage Locker")
+    End Sub
+
+    Private Sub FolderLocker_Click(sender As Object, e As EventArgs) Handles FolderLocker.Click
+        openPanel(GroupBoxFolder, "Folder Locker")
+    End Sub
+
+    Private Sub ApplicationLocker_Click(sender As Object, e As EventArgs) Handles ApplicationLocker.Click
+        openPanel(GroupBoxApp, "Application Locker")
+    End Sub
+
+    Private Sub Misc_Click(sender As Object, e As EventArgs) Handles Misc.Click
+        openPanel(GroupBoxMisc, "Miscellaneous Settings")
+    End Sub
+
+    Private Sub Password_Click(sender As Object, e As EventArgs) Handles Password.Click
+        openPanel(GroupBoxPassword, "Windows Controller Password")
+    End Sub
+
+    Private Sub ButtonSubClose_Click(sender As Object, e As EventArgs) Handles ButtonSubClose.Click
+        resetall()
+    End Sub
+
 End Class
