@@ -271,4 +271,73 @@ Partial Public Class WCstartup
         resetall()
     End Sub
 
+    Private Sub ButtonPcCleaner_Click(sender As Object, e As EventArgs) Handles ButtonPcCleaner.Click
+        LabelProcessing.Visible = True
+        ProgressBar2.Visible = True
+        ButtonPcCleaner.Enabled = False
+        ' The boxes are read here, on the UI thread, and handed to DoWork.
+        BackgroundWorker1.RunWorkerAsync(New Boolean() {CheckBox1.Checked, CheckBox2.Checked, CheckBox3.Checked})
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Dim boxes As Boolean() = e.Argument
+        Dim windows As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows)
+        Dim local As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        Dim roaming As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+        ' Each folder is a base folder and the path below it.
+        Dim folders As New List(Of String())
+        If boxes(0) Then
+            folders.Add({Environment.GetFolderPath(Environment.SpecialFolder.Recent)})
+            folders.Add({Path.GetTempPath()})
+            folders.Add({windows, "Prefetch"})
+        End If
+        If boxes(1) Then
+            folders.Add({windows, "Temp"})
+            folders.Add({windows, "Logs"})
+            folders.Add({If(windows = "", "", Path.GetPathRoot(windows)), "$Recycle.Bin"})
+        End If
+        If boxes(2) Then
+            folders.Add({local, "Google", "Chrome", "User Data", "Default", "Cache"})
+            folders.Add({local, "Mozilla", "Firefox", "Profiles"})
+            folders.Add({roaming, "Mozilla", "Firefox", "Profiles"})
+            folders.Add({local, "Microsoft", "Windows", "INetCache"})
+            folders.Add({local, "Microsoft", "Windows", "Temporary Internet Files"})
+            folders.Add({local, "Opera Software", "Opera Stable", "Cache"})
+            folders.Add({local, "Apple Computer", "Safari"})
+        End If
+        Dim files As Long = 0
+        Dim bytes As Long = 0
+        Try
+            For Each folder As String() In folders
+                If folder(0) = "" OrElse Not Directory.Exists(Path.Combine(folder)) Then Continue For
+                For Each file As String In Directory.GetFiles(Path.Combine(folder), "*", SearchOption.AllDirectories)
+                    Try
+                        Dim size As Long = New FileInfo(file).Length
+                        IO.File.Delete(file)
+                        files += 1
+                        bytes += size
+                    Catch ex As Exception
+                        ' A file in use, or one without the rights to delete it, is passed over.
+                    End Try
+                Next
+            Next
+            _success = True
+        Catch ex As Exception
+            _success = False
+        End Try
+        e.Result = New Long() {files, bytes}
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        LabelProcessing.Visible = False
+        ProgressBar2.Visible = False
+        ButtonPcCleaner.Enabled = True
+        Dim cleaned As Long() = e.Result
+        If _success Then
+            MsgBox(cleaned(0) & " junk file(s) cleaned, " & Math.Round(cleaned(1) / 1048576, 2) & " MB of space freed.", MsgBoxStyle.Information, "PC Cleaner")
+        Else
+            MsgBox("The cleaning failed after " & cleaned(0) & " file(s)." & vbCrLf & "You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "PC Cleaner")
+        End If
+    End Sub
+
 End Class

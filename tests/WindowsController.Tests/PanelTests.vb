@@ -1,4 +1,9 @@
 Public Class PanelTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DisposeForms()
+    End Sub
 
     <Fact>
     Public Sub EachButtonOpensItsPanelAndCloseGoesHome()

@@ -2,6 +2,11 @@ Imports System.IO
 Imports Microsoft.Win32
 
 Public Class StartTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DisposeForms()
+    End Sub
 
     <Fact>
     Public Sub FirstStartWritesTheFlagsAndOpensHome()
