@@ -340,4 +340,78 @@ Partial Public Class WCstartup
         End If
     End Sub
 
+    Private Const explorerPolicies As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
+    Private Const services As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\"
+
+    ' Writes one policy value under each name; a write that fails ends in the privilege message, and
+    ' success offers the logoff ("l") or, for a service, the restart ("r").
+    Private Sub setPolicy(ByVal flag As String, ByVal key As String, ByVal value As Integer, ByVal ParamArray names() As String)
+        Try
+            For Each name As String In names
+                My.Computer.Registry.SetValue(key, name, value, RegistryValueKind.DWord)
+            Next
+        Catch ex As Exception
+            MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+            Exit Sub
+        End Try
+        successLog(flag)
+    End Sub
+
+    Private Sub ButtonLockDrive_Click(sender As Object, e As EventArgs) Handles ButtonLockDrive.Click
+        ' An item reads like "C:\  Drive": A is bit 1, B bit 2, C bit 4 and so on.
+        setPolicy("l", explorerPolicies, 2 ^ (Asc(ComboBoxDrives.Text.ToUpper()) - Asc("A")), "NoDrives", "NoViewOnDrive")
+    End Sub
+
+    Private Sub ButtonUnlockDrive_Click(sender As Object, e As EventArgs) Handles ButtonUnlockDrive.Click
+        setPolicy("l", explorerPolicies, 0, "NoDrives", "NoViewOnDrive")
+    End Sub
+
+    Private Sub ButtonLockCD_Click(sender As Object, e As EventArgs) Handles ButtonLockCD.Click
+        setPolicy("r", services & "cdrom", 4, "Start")
+    End Sub
+
+    Private Sub ButtonUnlockCD_Click(sender As Object, e As EventArgs) Handles ButtonUnlockCD.Click
+        setPolicy("r", services & "cdrom", 1, "Start")
+    End Sub
+
+    Private Sub ButtonLockUsb_Click(sender As Object, e As EventArgs) Handles ButtonLockUsb.Click
+        setPolicy("r", services & "USBSTOR", 4, "Start")
+    End Sub
+
+    Private Sub ButtonUnlockUsb_Click(sender As Object, e As EventArgs) Handles ButtonUnlockUsb.Click
+        setPolicy("r", services & "USBSTOR", 3, "Start")
+    End Sub
+
+    Private Sub Lock_Click(sender As Object, e As EventArgs) Handles Lock.Click
+        setPolicy("l", explorerPolicies, 1, "NoRun")
+    End Sub
+
+    Private Sub ButtonRunUnlock_Click(sender As Object, e As EventArgs) Handles ButtonRunUnlock.Click
+        setPolicy("l", explorerPolicies, 0, "NoRun")
+    End Sub
+
+    Private Sub ButtonDesktopLock_Click(sender As Object, e As EventArgs) Handles ButtonDesktopLock.Click
+        setPolicy("l", explorerPolicies, 1, "NoDesktop")
+    End Sub
+
+    Private Sub ButtonDesktopUnlock_Click(sender As Object, e As EventArgs) Handles ButtonDesktopUnlock.Click
+        setPolicy("l", explorerPolicies, 0, "NoDesktop")
+    End Sub
+
+    Private Sub ButtonUninstallLock_Click(sender As Object, e As EventArgs) Handles ButtonUninstallLock.Click
+        setPolicy("l", "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", 1, "DisableRegistryTools")
+    End Sub
+
+    Private Sub ButtonUninstallUnlock_Click(sender As Object, e As EventArgs) Handles ButtonUninstallUnlock.Click
+        setPolicy("l", "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", 0, "DisableRegistryTools")
+    End Sub
+
+    Private Sub ButtonTrayHide_Click(sender As Object, e As EventArgs) Handles ButtonTrayHide.Click
+        setPolicy("l", explorerPolicies, 1, "NoTrayItemsDisplay")
+    End Sub
+
+    Private Sub ButtonTrayShow_Click(sender As Object, e As EventArgs) Handles ButtonTrayShow.Click
+        setPolicy("l", explorerPolicies, 0, "NoTrayItemsDisplay")
+    End Sub
+
 End Class

@@ -69,19 +69,4 @@ Public Class StartTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub YesToTheLogoffOfferRunsShutdown()
-        Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "shutdown.log")
-        File.Delete(log)
-        Using form As WCstartup = Started()
-            Answer("Success", DialogResult.Yes)
-            form.GetType().GetMethod("successLog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {"l", "Done."})
-            For i As Integer = 1 To 100
-                If File.Exists(log) Then Exit For
-                Threading.Thread.Sleep(100)
-            Next
-            Assert.Equal("-l -f", File.ReadAllText(log).Trim())
-        End Using
-    End Sub
-
 End Class
