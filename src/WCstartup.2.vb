@@ -257,6 +257,7 @@ Partial Public Class WCstartup
 
     Private Sub ApplicationLocker_Click(sender As Object, e As EventArgs) Handles ApplicationLocker.Click
         openPanel(GroupBoxApp, "Application Locker")
+        fillApplist()
     End Sub
 
     Private Sub Misc_Click(sender As Object, e As EventArgs) Handles Misc.Click
@@ -412,6 +413,106 @@ Partial Public Class WCstartup
 
     Private Sub ButtonTrayShow_Click(sender As Object, e As EventArgs) Handles ButtonTrayShow.Click
         setPolicy("l", explorerPolicies, 0, "NoTrayItemsDisplay")
+    End Sub
+
+    Private Sub ButtonBrowse_Click(sender As Object, e As EventArgs) Handles ButtonBrowse.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then TextBoxFolder.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    ' Adds (lock) or removes (unlock) the rule that denies Everyone full control of the chosen folder.
+    Private Sub folderAccess(ByVal lock As Boolean)
+        Dim done As String = If(lock, "locked.", "unlocked.")
+        If TextBoxFolder.Text = "" Then
+            MsgBox("Please select the folder to be " & done, MsgBoxStyle.Exclamation, "Folder Locker")
+            Exit Sub
+        End If
+        Try
+            Dim security As DirectorySecurity = Directory.GetAccessControl(TextBoxFolder.Text)
+            Dim rule As New FileSystemAccessRule("Everyone", FileSystemRights.FullControl, AccessControlType.Deny)
+            If lock Then security.AddAccessRule(rule) Else security.RemoveAccessRule(rule)
+            Directory.SetAccessControl(TextBoxFolder.Text, security)
+            MsgBox("The folder has been " & done, MsgBoxStyle.Information, "Folder Locker")
+        Catch ex As Exception
+            MsgBox("The folder could not be " & done & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Folder Locker")
+        End Try
+    End Sub
+
+    Private Sub ButtonLockFolder_Click(sender As Object, e As EventArgs) Handles ButtonLockFolder.Click
+        folderAccess(True)
+    End Sub
+
+    Private Sub ButtonUnlockFolder_Click(sender As Object, e As EventArgs) Handles ButtonUnlockFolder.Click
+        folderAccess(False)
+    End Sub
+
+    Private Const disallowRun As String = "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowRun"
+
+    ' Lists the applications that the DisallowRun policy keeps from running.
+    Private Sub fillApplist()
+        ListBoxApplist.Items.Clear()
+        Using key As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey(disallowRun)
+            If key IsNot Nothing Then
+                For Each name As String In key.GetValueNames()
+                    ListBoxApplist.Items.Add(key.GetValue(name))
+                Next
+            End If
+        End Using
+        ButtonUnlockApp.Enabled = ListBoxApplist.Items.Count > 0
+    End Sub
+
+    Private Sub ButtonLockApp_Click(sender As Object, e As EventArgs) Handles ButtonLockApp.Click
+        If TextBoxAppName.Text = "" Then
+            MsgBox("Please enter the name of the application to be locked.", MsgBoxStyle.Exclamation, "Application Locker")
+            Exit Sub
+        End If
+        Try
+            ' The values are numbered "1", "2", ...: the new one takes the first free number.
+            Dim number As Integer = 1
+            While My.Computer.Registry.GetValue("HKEY_CURRENT_USER\" & disallowRun, number.ToString, Nothing) IsNot Nothing
+                number += 1
+            End While
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\" & disallowRun, number.ToString, TextBoxAppName.Text, RegistryValueKind.String)
+        Catch ex As Exception
+            MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+            Exit Sub
+        End Try
+        TextBoxAppName.Clear()
+        fillApplist()
+        successLog("l")
+    End Sub
+
+    Private Sub ButtonUnlockApp_Click(sender As Object, e As EventArgs) Handles ButtonUnlockApp.Click
+        If ListBoxApplist.SelectedItem Is Nothing Then
+            MsgBox("Please select the application to be unlocked.", MsgBoxStyle.Exclamation, "Application Locker")
+            Exit Sub
+        End If
+        Try
+            Using key As RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey(disallowRun, True)
+                For Each name As String In key.GetValueNames()
+                    If key.GetValue(name).ToString = ListBoxApplist.SelectedItem.ToString Then
+                        key.DeleteValue(name)
+                        Exit For
+                    End If
+                Next
+            End Using
+        Catch ex As Exception
+            MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+            Exit Sub
+        End Try
+        fillApplist()
+        successLog("l")
+    End Sub
+
+    Private Sub ButtonBrowseFile_Click(sender As Object, e As EventArgs) Handles ButtonBrowseFile.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then TextBoxAppName.Text = Path.GetFileName(OpenFileDialog1.FileName)
+    End Sub
+
+    Private Sub ButtonGetAppList_Click(sender As Object, e As EventArgs) Handles ButtonGetAppList.Click
+        Dim names As New SortedSet(Of String)
+        For Each running As Process In Process.GetProcesses()
+            names.Add(running.ProcessName & ".exe")
+        Next
+        MsgBox(String.Join(", ", names), MsgBoxStyle.Information, "Running Applications")
     End Sub
 
 End Class

@@ -1,0 +1,53 @@
+Imports Microsoft.Win32
+
+Public Class AppLockerTests
+    Implements IDisposable
+
+    Private Const disallowRun As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowRun"
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DisposeForms()
+    End Sub
+
+    <Fact>
+    Public Sub LockTwoApplicationsAndUnlockOne()
+        Using form As WCstartup = Started()
+            form.ApplicationLocker.PerformClick()
+            Assert.False(form.ButtonUnlockApp.Enabled)
+            For Each name As String In {"calc.exe", "chrome.exe"}
+                form.TextBoxAppName.Text = name
+                Answer("Success", DialogResult.No)
+                form.ButtonLockApp.PerformClick()
+            Next
+            Assert.Equal("calc.exe", Registry.GetValue(disallowRun, "1", Nothing))
+            Assert.Equal("chrome.exe", Registry.GetValue(disallowRun, "2", Nothing))
+            form.ListBoxApplist.SelectedItem = "calc.exe"
+            Answer("Success", DialogResult.No)
+            form.ButtonUnlockApp.PerformClick()
+            Assert.Equal({"2"}, Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowRun").GetValueNames())
+            Assert.Equal({"chrome.exe"}, form.ListBoxApplist.Items.Cast(Of String))
+            ' A new lock takes the number that the unlock set free.
+            form.TextBoxAppName.Text = "notepad.exe"
+            Answer("Success", DialogResult.No)
+            form.ButtonLockApp.PerformClick()
+            Assert.Equal("notepad.exe", Registry.GetValue(disallowRun, "1", Nothing))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmptyNameOrFolderOnlySaysSo()
+        Using form As WCstartup = Started()
+            Dim said As New List(Of String)
+            form.ApplicationLocker.PerformClick()
+            Answer("Application Locker", DialogResult.OK, said)
+            form.ButtonLockApp.PerformClick()
+            Assert.Null(Registry.GetValue(disallowRun, "1", Nothing))
+            form.FolderLocker.PerformClick()
+            Answer("Folder Locker", DialogResult.OK, said)
+            form.ButtonLockFolder.PerformClick()
+            Assert.Equal({"Please enter the name of the application to be locked.", "Please select the folder to be locked."}, said)
+            Assert.Null(OpenForm("Success"))
+        End Using
+    End Sub
+
+End Class
