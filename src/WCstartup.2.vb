@@ -341,6 +341,11 @@ Partial Public Class WCstartup
         End If
     End Sub
 
+    ' The message that ends a registry write that failed.
+    Private Sub privilegeAlert()
+        MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+    End Sub
+
     Private Const explorerPolicies As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
     Private Const services As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\"
 
@@ -352,7 +357,7 @@ Partial Public Class WCstartup
                 My.Computer.Registry.SetValue(key, name, value, RegistryValueKind.DWord)
             Next
         Catch ex As Exception
-            MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+            privilegeAlert()
             Exit Sub
         End Try
         successLog(flag)
@@ -473,7 +478,7 @@ Partial Public Class WCstartup
             End While
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\" & disallowRun, number.ToString, TextBoxAppName.Text, RegistryValueKind.String)
         Catch ex As Exception
-            MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+            privilegeAlert()
             Exit Sub
         End Try
         TextBoxAppName.Clear()
@@ -496,7 +501,7 @@ Partial Public Class WCstartup
                 Next
             End Using
         Catch ex As Exception
-            MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
+            privilegeAlert()
             Exit Sub
         End Try
         fillApplist()
@@ -513,6 +518,39 @@ Partial Public Class WCstartup
             names.Add(running.ProcessName & ".exe")
         Next
         MsgBox(String.Join(", ", names), MsgBoxStyle.Information, "Running Applications")
+    End Sub
+
+    Private Sub ButtonPassword_Click(sender As Object, e As EventArgs) Handles ButtonPassword.Click
+        ' An empty message clears a box's error once it is right.
+        ErrorProvider1.SetError(passwordTextBox, If(passwordTextBox.Text = "", "Please enter a password.", ""))
+        ErrorProvider2.SetError(confirmPasswordTextBox, If(confirmPasswordTextBox.Text = passwordTextBox.Text, "", "The passwords do not match."))
+        If passwordTextBox.Text = "" OrElse confirmPasswordTextBox.Text <> passwordTextBox.Text Then Exit Sub
+        ProgressBar1.Value = passwordTextBox.Text.Length
+        Label18.Text = If(passwordTextBox.Text.Length < 6, "*weak", If(passwordTextBox.Text.Length < 10, "*medium", "*strong"))
+        Try
+            ' Only the password's hash is kept, beside the flag that makes Load ask for it.
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pHash", Admin.passwordHash(passwordTextBox.Text), RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pFlag", "1", RegistryValueKind.String)
+        Catch ex As Exception
+            privilegeAlert()
+            Exit Sub
+        End Try
+        passwordTextBox.Clear()
+        confirmPasswordTextBox.Clear()
+        MsgBox("The password has been saved. It will be asked for at every start of Windows Controller.", MsgBoxStyle.Information, "Windows Controller Password")
+    End Sub
+
+    Private Sub ButtonRemovePass_Click(sender As Object, e As EventArgs) Handles ButtonRemovePass.Click
+        Try
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pFlag", "0", RegistryValueKind.String)
+            Using key As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Policies\BTree", True)
+                key.DeleteValue("pHash", False)
+            End Using
+        Catch ex As Exception
+            privilegeAlert()
+            Exit Sub
+        End Try
+        MsgBox("The password has been removed.", MsgBoxStyle.Information, "Windows Controller Password")
     End Sub
 
 End Class

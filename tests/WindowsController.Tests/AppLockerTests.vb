@@ -1,13 +1,9 @@
 Imports Microsoft.Win32
 
 Public Class AppLockerTests
-    Implements IDisposable
+    Inherits UiTest
 
     Private Const disallowRun As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowRun"
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DisposeForms()
-    End Sub
 
     <Fact>
     Public Sub LockTwoApplicationsAndUnlockOne()

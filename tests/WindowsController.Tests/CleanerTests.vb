@@ -1,11 +1,7 @@
 Imports System.IO
 
 Public Class CleanerTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DisposeForms()
-    End Sub
+    Inherits UiTest
 
     ''' <summary>Clicks Start Cleaner and waits for its closing message.</summary>
     Private Shared Function Clean(ByVal form As WCstartup) As String

@@ -2,14 +2,10 @@ Imports System.IO
 Imports Microsoft.Win32
 
 Public Class LockTests
-    Implements IDisposable
+    Inherits UiTest
 
     Private Const explorer As String = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
     Private Const services As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\"
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DisposeForms()
-    End Sub
 
     Private Shared Sub Click(ByVal button As Button, Optional ByVal answer As DialogResult = DialogResult.No)
         Ui.Answer("Success", answer)

@@ -1,9 +1,5 @@
 Public Class PanelTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DisposeForms()
-    End Sub
+    Inherits UiTest
 
     <Fact>
     Public Sub EachButtonOpensItsPanelAndCloseGoesHome()

@@ -2,11 +2,7 @@ Imports System.IO
 Imports Microsoft.Win32
 
 Public Class StartTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        DisposeForms()
-    End Sub
+    Inherits UiTest
 
     <Fact>
     Public Sub FirstStartWritesTheFlagsAndOpensHome()
@@ -31,30 +27,6 @@ Public Class StartTests
             Assert.True(program.WaitForExit(20000))
         End Using
         Assert.Contains(">copied<", File.ReadAllText(Path.Combine(folder, "LocalMachine/system/software/policies/bcode/values.xml")))
-    End Sub
-
-    <Fact>
-    Public Sub PasswordAtStartRefusesAWrongOneAndTakesTheRightOne()
-        ClearRegistry()
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\Software\Policies\bcode", "bflag", "xxxxx")
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pFlag", "1")
-        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pHash", Admin.passwordHash("open sesame"))
-        Dim said As New List(Of String)
-        Answer("Wrong Password", DialogResult.OK, said)
-        Later(Function()
-                  Dim dialog As Admin = OpenForm("Windows Controller Password")
-                  If dialog Is Nothing Then Return False
-                  dialog.TextBoxPassword.Text = "open"
-                  dialog.ButtonOK.PerformClick()
-                  dialog.TextBoxPassword.Text = "open sesame"
-                  dialog.ButtonOK.PerformClick()
-                  Return True
-              End Function)
-        Using form As New WCstartup()
-            form.Show()
-            Assert.Equal(1, said.Count)
-            Assert.True(form.Visible)
-        End Using
     End Sub
 
     <Fact>

@@ -36,14 +36,6 @@ Friend Module Ui
               End Function)
     End Sub
 
-    ''' <summary>Disposes every form a test left open, so that none is left for a finalizer after the display is gone.</summary>
-    Friend Sub DisposeForms()
-        Dim forms As Form() = {My.MyProject.Forms.m_Admin, My.MyProject.Forms.m_SplashWait}
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(forms).ToList()
-            If f IsNot Nothing Then f.Dispose()
-        Next
-    End Sub
-
     Friend Sub ClearRegistry()
         Registry.LocalMachine.DeleteSubKeyTree("SYSTEM", False)
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE", False)
@@ -91,3 +83,17 @@ Friend Module Ui
     End Sub
 
 End Module
+
+''' <summary>A test class whose forms are all disposed after each test.</summary>
+Public MustInherit Class UiTest
+    Implements IDisposable
+
+    ' Disposes every form a test left open, so that none is left for a finalizer after the display is gone.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim forms As Form() = {My.MyProject.Forms.m_Admin, My.MyProject.Forms.m_SplashWait}
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(forms).ToList()
+            If f IsNot Nothing Then f.Dispose()
+        Next
+    End Sub
+
+End Class
