@@ -284,7 +284,6 @@ Partial Public Class WCstartup
         Dim boxes As Boolean() = e.Argument
         Dim windows As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows)
         Dim local As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
-        Dim roaming As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
         ' Each folder is a base folder and the path below it.
         Dim folders As New List(Of String())
         If boxes(0) Then
@@ -300,7 +299,6 @@ Partial Public Class WCstartup
         If boxes(2) Then
             folders.Add({local, "Google", "Chrome", "User Data", "Default", "Cache"})
             folders.Add({local, "Mozilla", "Firefox", "Profiles"})
-            folders.Add({roaming, "Mozilla", "Firefox", "Profiles"})
             folders.Add({local, "Microsoft", "Windows", "INetCache"})
             folders.Add({local, "Microsoft", "Windows", "Temporary Internet Files"})
             folders.Add({local, "Opera Software", "Opera Stable", "Cache"})
