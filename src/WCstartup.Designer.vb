@@ -1212,7 +1212,7 @@ Partial Class WCstartup
         Me.Password.BackColor = System.Drawing.Color.Transparent
         Me.Password.Image = CType(resources.GetObject("Password.Image"), System.Drawing.Image)
         Me.Password.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.Password.Margin = New System.Windows.Forms.Padding(0, 1, 10, 2)
+        Me.Password.Margin = New System.Windows.Forms.Padding(0, 1, 5, 2)
         Me.Password.Name = "Password"
         Me.Password.Overflow = System.Windows.Forms.ToolStripItemOverflow.Never
         Me.Password.Size = New System.Drawing.Size(80, 80)

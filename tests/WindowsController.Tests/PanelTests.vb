@@ -7,6 +7,8 @@ Public Class PanelTests
             Dim home As String = form.LabelBody.Text
             Dim panels As GroupBox() = {form.GroupBoxPcCleaner, form.GroupBoxDrive, form.GroupBoxUsb, form.GroupBoxFolder, form.GroupBoxApp, form.GroupBoxMisc, form.GroupBoxPassword}
             Dim buttons As ToolStripButton() = {form.PcCleaner, form.DriveLocker, form.USBLocker, form.FolderLocker, form.ApplicationLocker, form.Misc, form.Password}
+            ' All seven fit the tool strip; one that does not is dropped from it under Mono.
+            Assert.All(buttons, Sub(button) Assert.Equal(ToolStripItemPlacement.Main, button.Placement))
             For i As Integer = 0 To buttons.Length - 1
                 buttons(i).PerformClick()
                 For j As Integer = 0 To panels.Length - 1
