@@ -430,10 +430,11 @@ Partial Public Class WCstartup
             Exit Sub
         End If
         Try
-            Dim security As DirectorySecurity = Directory.GetAccessControl(TextBoxFolder.Text)
+            Dim folder As New DirectoryInfo(TextBoxFolder.Text)
+            Dim security As DirectorySecurity = folder.GetAccessControl()
             Dim rule As New FileSystemAccessRule("Everyone", FileSystemRights.FullControl, AccessControlType.Deny)
-            If lock Then security.AddAccessRule(rule) Else security.RemoveAccessRule(rule)
-            Directory.SetAccessControl(TextBoxFolder.Text, security)
+            If lock Then security.AddAccessRule(rule) Else security.RemoveAccessRuleSpecific(rule)
+            folder.SetAccessControl(security)
             MsgBox("The folder has been " & done, MsgBoxStyle.Information, "Folder Locker")
         Catch ex As Exception
             MsgBox("The folder could not be " & done & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Folder Locker")

@@ -1,3 +1,6 @@
+Imports System.IO
+Imports System.Security.AccessControl
+Imports System.Security.Principal
 Imports Microsoft.Win32
 
 Public Class AppLockerTests
@@ -43,6 +46,35 @@ Public Class AppLockerTests
             form.ButtonLockFolder.PerformClick()
             Assert.Equal({"Please enter the name of the application to be locked.", "Please select the folder to be locked."}, said)
             Assert.Null(OpenForm("Success"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FolderLockDeniesEveryoneAndUnlockRemovesTheRule()
+        Using form As WCstartup = Started()
+            Dim said As New List(Of String)
+            Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "private")).FullName
+            Dim missing As String = Path.Combine(folder, "missing")
+            ' The rules of a folder, read through the same DirectoryInfo the program uses.
+            Dim rules = Function(name As String) New DirectoryInfo(name).GetAccessControl().GetAccessRules(True, False, GetType(SecurityIdentifier)).Cast(Of FileSystemAccessRule)
+            Dim click = Sub(name As String, button As Button)
+                            form.TextBoxFolder.Text = name
+                            Answer("Folder Locker", DialogResult.OK, said)
+                            button.PerformClick()
+                        End Sub
+            form.FolderLocker.PerformClick()
+            click(folder, form.ButtonLockFolder)
+            Dim rule As FileSystemAccessRule = rules(folder).Single()
+            Assert.Equal(AccessControlType.Deny, rule.AccessControlType)
+            Assert.Equal(FileSystemRights.FullControl, rule.FileSystemRights)
+            Assert.Equal(New SecurityIdentifier(WellKnownSidType.WorldSid, Nothing), rule.IdentityReference)
+            click(folder, form.ButtonUnlockFolder)
+            Assert.Empty(rules(folder))
+            click(missing, form.ButtonLockFolder)
+            Assert.Equal({"The folder has been locked.", "The folder has been unlocked."}, said.Take(2))
+            Assert.StartsWith("The folder could not be locked.", said(2))
+            Directory.CreateDirectory(missing)
+            Assert.Empty(rules(missing))
         End Using
     End Sub
 
