@@ -105,28 +105,28 @@ Partial Public Class WCstartup
             initial()
         End Try
 
-        ' Any failure in this block, such as a missing processor entry, skips the "pFlag" password
-        ' check at the end of the block.
         Try
             Dim os As OperatingSystem = Environment.OSVersion 'For previous VB 2.0-5.0 use the GetVersion API
             LabelOS.Text = My.Computer.Info.OSFullName.ToString & " " & os.ServicePack.ToString & vbCrLf
             LabelOS.Text &= My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", Nothing).ToString & ", "
-            ' Uses decimal gigabytes for the threshold and the GB figure but binary megabytes
-            ' below it. For example, 8,589,934,592 bytes gives 8.59, shown as "9 GB RAM".
-            ' 536,870,912 bytes is under 1, so it is shown as "512 MB RAM".
-            If My.Computer.Info.TotalPhysicalMemory / 1000000000 < 1 Then
+            ' Binary units: 8,589,934,592 bytes is shown as "8 GB RAM", and 536,870,912 bytes,
+            ' under 1 GB, as "512 MB RAM".
+            If My.Computer.Info.TotalPhysicalMemory / 1073741824 < 1 Then
                 LabelOS.Text &= (Math.Round(My.Computer.Info.TotalPhysicalMemory / 1048576).ToString & " MB RAM")
             Else
-                LabelOS.Text &= (Math.Round(My.Computer.Info.TotalPhysicalMemory / 1000000000).ToString & " GB RAM")
-            End If
-            If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pFlag", "0").ToString = "1" Then
-                ' When "pFlag" is "1", anything other than OK from the Admin dialog ends the
-                ' application.
-                If Not (Admin.ShowDialog() = DialogResult.OK) Then Environment.Exit(0)
+                LabelOS.Text &= (Math.Round(My.Computer.Info.TotalPhysicalMemory / 1073741824).ToString & " GB RAM")
             End If
         Catch ex As Exception
             MsgBox("You must have Administrative Privilege to run this application.", MsgBoxStyle.Information, "Windows Controller Alert")
         End Try
+
+        ' Outside the display block's Try, so that no failure there skips it. CStr reads a missing
+        ' BTree key (Nothing) as no password.
+        If CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Policies\BTree", "pFlag", "0")) = "1" Then
+            ' When "pFlag" is "1", anything other than OK from the Admin dialog ends the
+            ' application.
+            If Not (Admin.ShowDialog() = DialogResult.OK) Then Environment.Exit(0)
+        End If
 
         ' Must be built before resetall() runs, because resetall copies it into LabelBody.
         bodytext = vbCrLf & vbCrLf & "Windows Controller is the number-one tool for cleaning your Windows PC by detecting and removing Junk files, Browser cache and other unnecessary files." & vbCrLf & vbCrLf

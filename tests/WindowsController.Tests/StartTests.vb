@@ -34,8 +34,9 @@ Public Class StartTests
         Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString)).FullName
         WriteValue(folder, "SYSTEM\Software\Policies\bcode", "bflag", "xxxxx")
         WriteValue(folder, "SOFTWARE\Policies\BTree", "pFlag", "1")
-        WriteValue(folder, "HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", "CPU")
+        ' No processor entry: the display fails and says so, and the password is still asked.
         Using program As Process = StartProgram(folder)
+            PressIn("Windows Controller Alert", "Return")
             PressIn("Windows Controller Password", "Escape")
             Assert.True(program.WaitForExit(20000))
         End Using
