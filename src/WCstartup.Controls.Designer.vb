@@ -46,14 +46,14 @@ Partial Class WCstartup
     Friend WithEvents ButtonBrowseFile As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents GroupBoxMisc As System.Windows.Forms.GroupBox
-    Friend WithEvents Lock As System.Windows.Forms.Button
+    Friend WithEvents ButtonRunLock As System.Windows.Forms.Button
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents ButtonRunUnlock As System.Windows.Forms.Button
     Friend WithEvents ButtonTrayShow As System.Windows.Forms.Button
     Friend WithEvents ButtonTrayHide As System.Windows.Forms.Button
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents ButtonUninstallUnlock As System.Windows.Forms.Button
-    Friend WithEvents ButtonUninstallLock As System.Windows.Forms.Button
+    Friend WithEvents ButtonRegistryUnlock As System.Windows.Forms.Button
+    Friend WithEvents ButtonRegistryLock As System.Windows.Forms.Button
     Friend WithEvents Label15 As System.Windows.Forms.Label
 
 End Class

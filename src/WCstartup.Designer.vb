@@ -46,14 +46,14 @@ Partial Class WCstartup
         Me.ButtonTrayShow = New System.Windows.Forms.Button()
         Me.ButtonTrayHide = New System.Windows.Forms.Button()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.ButtonUninstallUnlock = New System.Windows.Forms.Button()
-        Me.ButtonUninstallLock = New System.Windows.Forms.Button()
+        Me.ButtonRegistryUnlock = New System.Windows.Forms.Button()
+        Me.ButtonRegistryLock = New System.Windows.Forms.Button()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.ButtonDesktopUnlock = New System.Windows.Forms.Button()
         Me.ButtonDesktopLock = New System.Windows.Forms.Button()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.ButtonRunUnlock = New System.Windows.Forms.Button()
-        Me.Lock = New System.Windows.Forms.Button()
+        Me.ButtonRunLock = New System.Windows.Forms.Button()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.GroupBoxFolder = New System.Windows.Forms.GroupBox()
         Me.ButtonUnlockFolder = New System.Windows.Forms.Button()
@@ -558,14 +558,14 @@ Partial Class WCstartup
         Me.GroupBoxMisc.Controls.Add(Me.ButtonTrayShow)
         Me.GroupBoxMisc.Controls.Add(Me.ButtonTrayHide)
         Me.GroupBoxMisc.Controls.Add(Me.Label17)
-        Me.GroupBoxMisc.Controls.Add(Me.ButtonUninstallUnlock)
-        Me.GroupBoxMisc.Controls.Add(Me.ButtonUninstallLock)
+        Me.GroupBoxMisc.Controls.Add(Me.ButtonRegistryUnlock)
+        Me.GroupBoxMisc.Controls.Add(Me.ButtonRegistryLock)
         Me.GroupBoxMisc.Controls.Add(Me.Label15)
         Me.GroupBoxMisc.Controls.Add(Me.ButtonDesktopUnlock)
         Me.GroupBoxMisc.Controls.Add(Me.ButtonDesktopLock)
         Me.GroupBoxMisc.Controls.Add(Me.Label14)
         Me.GroupBoxMisc.Controls.Add(Me.ButtonRunUnlock)
-        Me.GroupBoxMisc.Controls.Add(Me.Lock)
+        Me.GroupBoxMisc.Controls.Add(Me.ButtonRunLock)
         Me.GroupBoxMisc.Controls.Add(Me.Label16)
         Me.GroupBoxMisc.Location = New System.Drawing.Point(3, 88)
         Me.GroupBoxMisc.Name = "GroupBoxMisc"
@@ -611,31 +611,31 @@ Partial Class WCstartup
         Me.Label17.TabIndex = 13
         Me.Label17.Text = "Tray Icons (Desktop Taskbar):"
         '
-        'ButtonUninstallUnlock
+        'ButtonRegistryUnlock
         '
-        Me.ButtonUninstallUnlock.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonUninstallUnlock.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonUninstallUnlock.ForeColor = System.Drawing.Color.DimGray
-        Me.ButtonUninstallUnlock.Location = New System.Drawing.Point(396, 162)
-        Me.ButtonUninstallUnlock.Name = "ButtonUninstallUnlock"
-        Me.ButtonUninstallUnlock.Size = New System.Drawing.Size(98, 25)
-        Me.ButtonUninstallUnlock.TabIndex = 5
-        Me.ButtonUninstallUnlock.Text = "Unlock"
-        Me.ToolTip1.SetToolTip(Me.ButtonUninstallUnlock, "Unlock Registry Editor")
-        Me.ButtonUninstallUnlock.UseVisualStyleBackColor = True
+        Me.ButtonRegistryUnlock.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonRegistryUnlock.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonRegistryUnlock.ForeColor = System.Drawing.Color.DimGray
+        Me.ButtonRegistryUnlock.Location = New System.Drawing.Point(396, 162)
+        Me.ButtonRegistryUnlock.Name = "ButtonRegistryUnlock"
+        Me.ButtonRegistryUnlock.Size = New System.Drawing.Size(98, 25)
+        Me.ButtonRegistryUnlock.TabIndex = 5
+        Me.ButtonRegistryUnlock.Text = "Unlock"
+        Me.ToolTip1.SetToolTip(Me.ButtonRegistryUnlock, "Unlock Registry Editor")
+        Me.ButtonRegistryUnlock.UseVisualStyleBackColor = True
         '
-        'ButtonUninstallLock
+        'ButtonRegistryLock
         '
-        Me.ButtonUninstallLock.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ButtonUninstallLock.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonUninstallLock.ForeColor = System.Drawing.Color.DimGray
-        Me.ButtonUninstallLock.Location = New System.Drawing.Point(270, 162)
-        Me.ButtonUninstallLock.Name = "ButtonUninstallLock"
-        Me.ButtonUninstallLock.Size = New System.Drawing.Size(98, 25)
-        Me.ButtonUninstallLock.TabIndex = 4
-        Me.ButtonUninstallLock.Text = "Lock"
-        Me.ToolTip1.SetToolTip(Me.ButtonUninstallLock, "Lock Registry Editor")
-        Me.ButtonUninstallLock.UseVisualStyleBackColor = True
+        Me.ButtonRegistryLock.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonRegistryLock.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonRegistryLock.ForeColor = System.Drawing.Color.DimGray
+        Me.ButtonRegistryLock.Location = New System.Drawing.Point(270, 162)
+        Me.ButtonRegistryLock.Name = "ButtonRegistryLock"
+        Me.ButtonRegistryLock.Size = New System.Drawing.Size(98, 25)
+        Me.ButtonRegistryLock.TabIndex = 4
+        Me.ButtonRegistryLock.Text = "Lock"
+        Me.ToolTip1.SetToolTip(Me.ButtonRegistryLock, "Lock Registry Editor")
+        Me.ButtonRegistryLock.UseVisualStyleBackColor = True
         '
         'Label15
         '
@@ -698,18 +698,18 @@ Partial Class WCstartup
         Me.ToolTip1.SetToolTip(Me.ButtonRunUnlock, "Unlock Run comand prompt")
         Me.ButtonRunUnlock.UseVisualStyleBackColor = True
         '
-        'Lock
+        'ButtonRunLock
         '
-        Me.Lock.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Lock.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Lock.ForeColor = System.Drawing.Color.DimGray
-        Me.Lock.Location = New System.Drawing.Point(270, 37)
-        Me.Lock.Name = "Lock"
-        Me.Lock.Size = New System.Drawing.Size(98, 25)
-        Me.Lock.TabIndex = 0
-        Me.Lock.Text = "Lock"
-        Me.ToolTip1.SetToolTip(Me.Lock, "Lock Run comand prompt" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
-        Me.Lock.UseVisualStyleBackColor = True
+        Me.ButtonRunLock.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ButtonRunLock.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonRunLock.ForeColor = System.Drawing.Color.DimGray
+        Me.ButtonRunLock.Location = New System.Drawing.Point(270, 37)
+        Me.ButtonRunLock.Name = "ButtonRunLock"
+        Me.ButtonRunLock.Size = New System.Drawing.Size(98, 25)
+        Me.ButtonRunLock.TabIndex = 0
+        Me.ButtonRunLock.Text = "Lock"
+        Me.ToolTip1.SetToolTip(Me.ButtonRunLock, "Lock Run comand prompt" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
+        Me.ButtonRunLock.UseVisualStyleBackColor = True
         '
         'Label16
         '

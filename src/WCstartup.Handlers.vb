@@ -386,7 +386,7 @@ Partial Public Class WCstartup
         setPolicy("r", services & "USBSTOR", 3, "Start")
     End Sub
 
-    Private Sub Lock_Click(sender As Object, e As EventArgs) Handles Lock.Click
+    Private Sub ButtonRunLock_Click(sender As Object, e As EventArgs) Handles ButtonRunLock.Click
         setPolicy("l", explorerPolicies, 1, "NoRun")
     End Sub
 
@@ -402,11 +402,11 @@ Partial Public Class WCstartup
         setPolicy("l", explorerPolicies, 0, "NoDesktop")
     End Sub
 
-    Private Sub ButtonUninstallLock_Click(sender As Object, e As EventArgs) Handles ButtonUninstallLock.Click
+    Private Sub ButtonRegistryLock_Click(sender As Object, e As EventArgs) Handles ButtonRegistryLock.Click
         setPolicy("l", "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", 1, "DisableRegistryTools")
     End Sub
 
-    Private Sub ButtonUninstallUnlock_Click(sender As Object, e As EventArgs) Handles ButtonUninstallUnlock.Click
+    Private Sub ButtonRegistryUnlock_Click(sender As Object, e As EventArgs) Handles ButtonRegistryUnlock.Click
         setPolicy("l", "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", 0, "DisableRegistryTools")
     End Sub
 

@@ -33,9 +33,9 @@ Public Class LockTests
             Click(form.ButtonUnlockUsb)
             Assert.Equal(3, Registry.GetValue(services & "USBSTOR", "Start", Nothing))
             form.Misc.PerformClick()
-            Click(form.ButtonUninstallLock)
+            Click(form.ButtonRegistryLock)
             Assert.Equal(1, Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableRegistryTools", Nothing))
-            Click(form.ButtonUninstallUnlock)
+            Click(form.ButtonRegistryUnlock)
             Assert.Equal(0, Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Policies\System", "DisableRegistryTools", Nothing))
             Assert.True(form.Visible)
         End Using
