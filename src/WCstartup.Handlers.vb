@@ -26,7 +26,7 @@ Partial Public Class WCstartup
         ButtonSubClose.Visible = False
         ' Cleared first so that repeated resets do not duplicate drive entries.
         ComboBoxDrives.Items.Clear()
-        For Each d As Object In DriveInfo.GetDrives()
+        For Each d As DriveInfo In DriveInfo.GetDrives()
             If (d.DriveType = DriveType.Fixed) Then
                 ' DriveInfo.ToString gives the root name, so an item reads like "C:\  Drive".
                 ComboBoxDrives.Items.Add(d.ToString & "  Drive")
@@ -106,8 +106,7 @@ Partial Public Class WCstartup
         End Try
 
         Try
-            Dim os As OperatingSystem = Environment.OSVersion 'For previous VB 2.0-5.0 use the GetVersion API
-            LabelOS.Text = My.Computer.Info.OSFullName.ToString & " " & os.ServicePack.ToString & vbCrLf
+            LabelOS.Text = My.Computer.Info.OSFullName & " " & Environment.OSVersion.ServicePack & vbCrLf
             LabelOS.Text &= My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", Nothing).ToString & ", "
             ' Binary units: 8,589,934,592 bytes is shown as "8 GB RAM", and 536,870,912 bytes,
             ' under 1 GB, as "512 MB RAM".
